@@ -21,9 +21,9 @@ Public Class BraveTro
     Private m_IPOSeries As String
     Private m_Type As String
     Private m_IPODate As Date
-    Private m_IPONumber As [Integer]
-    Private m_TerminalNumber As [Integer]
-    Private m_StoreCode As [Integer]
+    Private m_IPONumber As Integer
+    Private m_TerminalNumber As Integer
+    Private m_StoreCode As Integer
     Private m_isPending As Boolean
 
 
