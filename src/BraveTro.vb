@@ -116,11 +116,6 @@ Public Class BraveTro
 
             ReportObject = "3"
 
-            paramList.Add("gDate", m_date)
-            paramList.Add("gSeries", m_IPOSeries)
-            paramList.Add("gNumber", m_IPONumber)
-            paramList.Add("SCode", m_StoreCode)
-            paramList.Add("RCode", CType(m_Mode, Integer))
             strPrintText = IPOPrintHelper.GetInternalPOCopyDetail4Print(Con, paramList, m_isPending, 0)
 
 
@@ -141,7 +136,7 @@ Public Class BraveTro
                 ds1 = New DataSet
                 ds1.ReadXml(sReader)
 
-                ds1.Tables(0).TableName = "Products"
+                ds1.Tables(0).TableName = "Product"
 
                 ReportObject = "5"
 
