@@ -104,7 +104,7 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>The text of an RTF document: groups such as the font and colour tables and
         ''' {\* ...} destinations are skipped, \par and \line become line breaks.</summary>
-        Public Shared Function RtfToText(ByVal rtf As String) As String
+        Private Shared Function RtfToText(ByVal rtf As String) As String
             Dim result As New System.Text.StringBuilder
             Dim skipStack As New Stack(Of Boolean)
             Dim skip As Boolean = False
