@@ -159,13 +159,20 @@ Public Class ShowBraveTroTests
         End Try
     End Sub
 
-    ''' <summary>The site restarts when Web.config changes: the element's text once it is expected, or as last seen.</summary>
+    ''' <summary>
+    ''' The site restarts when Web.config changes, and a request that comes while it unloads
+    ''' fails: the element's text once it is expected, or as last seen.
+    ''' </summary>
     Private Function FetchAfterRestart(ByVal id As String, ByVal expected As String) As String
         Dim seen As String = Nothing
         For attempt As Integer = 1 To 30
-            seen = Text(Fetch(), id)
+            Thread.Sleep(2000)
+            Try
+                seen = Text(Fetch(), id)
+            Catch ex As Net.WebException
+                seen = ex.Message
+            End Try
             If seen = expected Then Exit For
-            Thread.Sleep(1000)
         Next
         Return seen
     End Function
