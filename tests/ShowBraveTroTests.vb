@@ -90,7 +90,7 @@ Public Class ShowBraveTroTests
     End Sub
 
     <Fact>
-    Public Sub ProductGridIsPaddedToFiveRowsAndTotalledOverItsLines()
+    Public Sub ProductGridIsPaddedToFiveRowsAndTotalledInFiguresAndWords()
         NewOrder()
         AddLine(1, "Cotton Kurta", 2, 50D, 5D)
         AddLine(2, "Linen Shirt", 3, 10D, 12D)
@@ -102,12 +102,14 @@ Public Class ShowBraveTroTests
         Assert.Equal("130.00", Text(html, "cellmrptotal"))
 
         For line As Integer = 3 To 6
-            AddLine(line, "Denim Jeans", 1, 100D, 0D)
+            AddLine(line, "Denim Jeans", 1, 31215.35D, 0D)
         Next
         html = Fetch()
         Assert.Equal(6, Texts(html, "cellSno").Length)
         Assert.Equal("Tot Prod/Qty     :6/9", Text(html, "celllblto"))
-        Assert.Equal("538.60", Text(html, "cellTotalAmt"))
+        Assert.Equal("125000.00", Text(html, "cellTotalAmt"))
+        Assert.Equal("124991.40", Text(html, "cellmrptotal"))
+        Assert.Equal("One Lakh Twenty Five Thousand Only", Text(html, "lblAmtInWords"))
     End Sub
 
     <Fact>
