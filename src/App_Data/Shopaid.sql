@@ -65,6 +65,14 @@ CREATE TABLE InternalPODetail (
     FOREIGN KEY (StoreCode, RegionCode, IPOSeries, IPONumber, IPODate) REFERENCES InternalPO
 );
 
+-- A line's value, quantity times price, and its tax, each rounded to paise: the detail
+-- procedure's TotalPrice is their sum, and the header's totals add them up over the lines.
+CREATE VIEW InternalPOLine AS
+    SELECT d.*,
+        round(d.IndentQuantity * d.PurchasePrice, 2) AS LineValue,
+        round(d.IndentQuantity * d.PurchasePrice * d.TaxPercent / 100, 2) AS LineTax
+    FROM InternalPODetail d;
+
 -- <StoreDetails><Store StoreName="..." .../></StoreDetails>, every attribute present and empty
 -- where the store has no value; NULL when there is no such store.
 DROP FUNCTION IF EXISTS ssp_GetStoreDetails4PrintOut;
@@ -91,7 +99,6 @@ $$;
 
 -- The parameters are named as IPOPrintHelper passes them, case and all. TransID, the
 -- transaction type, does not change the order found.
--- A line's amount is its value, quantity times price, plus its tax, each rounded to paise.
 DROP FUNCTION IF EXISTS ssp_GetInternalPOCopyHeader4Print;
 CREATE FUNCTION ssp_GetInternalPOCopyHeader4Print("gDate" text, "gSeries" text, "gNumber" integer, "SCode" integer,
         "RCode" integer, "TransID" integer, "gPending" boolean) RETURNS text LANGUAGE sql STABLE AS $$
@@ -104,10 +111,10 @@ CREATE FUNCTION ssp_GetInternalPOCopyHeader4Print("gDate" text, "gSeries" text, 
         t.NetQuantity AS "NetQuantity",
         coalesce(h.Remarks, '') AS "Remarks")))::text
     FROM InternalPO h,
-        LATERAL (SELECT coalesce(sum(round(d.IndentQuantity * d.PurchasePrice, 2)), 0) AS SubTotal,
-                        coalesce(sum(round(d.IndentQuantity * d.PurchasePrice * d.TaxPercent / 100, 2)), 0) AS TotalVat,
+        LATERAL (SELECT coalesce(sum(d.LineValue), 0) AS SubTotal,
+                        coalesce(sum(d.LineTax), 0) AS TotalVat,
                         coalesce(sum(d.IndentQuantity), 0) AS NetQuantity
-                 FROM InternalPODetail d
+                 FROM InternalPOLine d
                  WHERE (d.StoreCode, d.RegionCode, d.IPOSeries, d.IPONumber, d.IPODate)
                      = (h.StoreCode, h.RegionCode, h.IPOSeries, h.IPONumber, h.IPODate)) t
     WHERE h.StoreCode = "SCode" AND h.RegionCode = "RCode" AND h.IPOSeries = "gSeries"
@@ -125,11 +132,10 @@ CREATE FUNCTION ssp_GetInternalPOCopyDetail4Print("gDate" text, "gSeries" text, 
         d.IndentQuantity AS "IndentQuantity",
         d.PurchasePrice AS "PurchasePrice",
         d.TaxPercent || '%' AS "TaxDescription",
-        round(d.IndentQuantity * d.PurchasePrice, 2)
-            + round(d.IndentQuantity * d.PurchasePrice * d.TaxPercent / 100, 2) AS "TotalPrice"))
+        d.LineValue + d.LineTax AS "TotalPrice"))
         ORDER BY d.LineNumber))::text
     FROM InternalPO h
-        JOIN InternalPODetail d ON (d.StoreCode, d.RegionCode, d.IPOSeries, d.IPONumber, d.IPODate)
+        JOIN InternalPOLine d ON (d.StoreCode, d.RegionCode, d.IPOSeries, d.IPONumber, d.IPODate)
             = (h.StoreCode, h.RegionCode, h.IPOSeries, h.IPONumber, h.IPODate)
     WHERE h.StoreCode = "SCode" AND h.RegionCode = "RCode" AND h.IPOSeries = "gSeries"
         AND h.IPONumber = "gNumber" AND h.IPODate = "gDate"::date AND h.IsPending = "gPending"
