@@ -141,7 +141,8 @@ Public Class BraveTro
                 ReportObject = "5"
 
                 ' The first store lookup uses the header's warehouse code. It fills the
-                ' issuing store's caption, address and tax numbers.
+                ' issuing store's caption, address and tax numbers. When the warehouse code
+                ' is 0, those blocks keep their designed text.
                 If ds.Tables(0).Rows(0)("WarehouseCode") <> 0 Then
                     strOutput = POPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", ds.Tables(0).Rows(0)("WarehouseCode"))
 
@@ -157,24 +158,24 @@ Public Class BraveTro
                         Throw New ApplicationException(strOutput & " - ssp_GetStoreDetails4PrintOut")
 
                     End If
+
+                    ' The double-slash path searches the whole document and takes the first Store
+                    ' element found.
+                    nSelect = xmlParser.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+
+                    ReportObject = "6"
+
+                    ' The brand name is preferred for the caption. The plain store name is used
+                    ' only when the brand name is empty.
+                    If Not nSelect.Attributes("StoreBrandName").Value = "" Then
+                        strCaption = nSelect.Attributes("StoreBrandName").Value
+                    Else
+                        strCaption = nSelect.Attributes("StoreName").Value
+                    End If
+
+                    NornenoReport.cellStrBrName.Text = strCaption
+                    NornenoReport.CellStoreBrand.Text = nSelect.Attributes("StoreBrandName1").Value
                 End If
-
-                ' The double-slash path searches the whole document and takes the first Store
-                ' element found.
-                nSelect = xmlParser.DocumentElement.SelectSingleNode("//StoreDetails/Store")
-
-                ReportObject = "6"
-
-                ' The brand name is preferred for the caption. The plain store name is used
-                ' only when the brand name is empty.
-                If Not nSelect.Attributes("StoreBrandName").Value = "" Then
-                    strCaption = nSelect.Attributes("StoreBrandName").Value
-                Else
-                    strCaption = nSelect.Attributes("StoreName").Value
-                End If
-
-                NornenoReport.cellStrBrName.Text = strCaption
-                NornenoReport.CellStoreBrand.Text = nSelect.Attributes("StoreBrandName1").Value
 
                 Dim strChk As String = ""
 
@@ -193,79 +194,81 @@ Public Class BraveTro
 
                 ReportObject = "8"
 
-                ' Each address line ends with a comma and a line break. The city line ends
-                ' with a full stop.
-                If Not nSelect.Attributes("Address1").Value = "" Then
-                    stringbuilder1.Append(nSelect.Attributes("Address1").Value + "," + vbCrLf)
-                End If
+                If ds.Tables(0).Rows(0)("WarehouseCode") <> 0 Then
+                    ' Each address line ends with a comma and a line break. The city line ends
+                    ' with a full stop.
+                    If Not nSelect.Attributes("Address1").Value = "" Then
+                        stringbuilder1.Append(nSelect.Attributes("Address1").Value + "," + vbCrLf)
+                    End If
 
-                If Not nSelect.Attributes("Address2").Value = "" Then
-                    stringbuilder1.Append(nSelect.Attributes("Address2").Value + "," + vbCrLf)
-                End If
+                    If Not nSelect.Attributes("Address2").Value = "" Then
+                        stringbuilder1.Append(nSelect.Attributes("Address2").Value + "," + vbCrLf)
+                    End If
 
-                If Not nSelect.Attributes("Address3").Value = "" Then
-                    stringbuilder1.Append(nSelect.Attributes("Address3").Value + "," + vbCrLf)
-                End If
+                    If Not nSelect.Attributes("Address3").Value = "" Then
+                        stringbuilder1.Append(nSelect.Attributes("Address3").Value + "," + vbCrLf)
+                    End If
 
-                If (Not nSelect.Attributes("CityName").Value = "") And (Not nSelect.Attributes("Pincode").Value = "") Then
-                    stringbuilder1.Append(nSelect.Attributes("CityName").Value + " - " + nSelect.Attributes("Pincode").Value + "." + vbCrLf)
-                Else
-                    ' When the pincode is empty, the city is printed alone with its full stop.
-                    stringbuilder1.Append(nSelect.Attributes("CityName").Value + "." + vbCrLf)
-                End If
+                    If (Not nSelect.Attributes("CityName").Value = "") And (Not nSelect.Attributes("Pincode").Value = "") Then
+                        stringbuilder1.Append(nSelect.Attributes("CityName").Value + " - " + nSelect.Attributes("Pincode").Value + "." + vbCrLf)
+                    Else
+                        ' When the pincode is empty, the city is printed alone with its full stop.
+                        stringbuilder1.Append(nSelect.Attributes("CityName").Value + "." + vbCrLf)
+                    End If
 
-                If (Not nSelect.Attributes("Mobile").Value = "") And (Not nSelect.Attributes("LandLine").Value = "") Then
-                    stringbuilder1.Append("Mobile : " + nSelect.Attributes("Mobile").Value + " , Telephone No : " + nSelect.Attributes("LandLine").Value + "")
-                ElseIf (Not nSelect.Attributes("Mobile").Value = "") Then
-                    stringbuilder1.Append("Mobile : " + nSelect.Attributes("Mobile").Value + " ")
-                ElseIf (Not nSelect.Attributes("LandLine").Value = "") Then
-                    stringbuilder1.Append("Telephone No : " + nSelect.Attributes("LandLine").Value + " ")
-                End If
-                ' This line break is added even when neither phone number exists, which leaves
-                ' the fax and email line on its own row.
-                stringbuilder1.Append(vbCrLf)
+                    If (Not nSelect.Attributes("Mobile").Value = "") And (Not nSelect.Attributes("LandLine").Value = "") Then
+                        stringbuilder1.Append("Mobile : " + nSelect.Attributes("Mobile").Value + " , Telephone No : " + nSelect.Attributes("LandLine").Value + "")
+                    ElseIf (Not nSelect.Attributes("Mobile").Value = "") Then
+                        stringbuilder1.Append("Mobile : " + nSelect.Attributes("Mobile").Value + " ")
+                    ElseIf (Not nSelect.Attributes("LandLine").Value = "") Then
+                        stringbuilder1.Append("Telephone No : " + nSelect.Attributes("LandLine").Value + " ")
+                    End If
+                    ' This line break is added even when neither phone number exists, which leaves
+                    ' the fax and email line on its own row.
+                    stringbuilder1.Append(vbCrLf)
 
-                If (Not nSelect.Attributes("Fax").Value = "") And (Not nSelect.Attributes("Email").Value = "") Then
-                    stringbuilder1.Append("Fax : " + nSelect.Attributes("Fax").Value + " , Email : " + nSelect.Attributes("Email").Value)
-                ElseIf (Not nSelect.Attributes("Fax").Value = "") Then
-                    stringbuilder1.Append("Fax : " + nSelect.Attributes("Fax").Value + " ")
-                ElseIf (Not nSelect.Attributes("Email").Value = "") Then
-                    stringbuilder1.Append("Email :  " + nSelect.Attributes("Email").Value + " ")
-                End If
+                    If (Not nSelect.Attributes("Fax").Value = "") And (Not nSelect.Attributes("Email").Value = "") Then
+                        stringbuilder1.Append("Fax : " + nSelect.Attributes("Fax").Value + " , Email : " + nSelect.Attributes("Email").Value)
+                    ElseIf (Not nSelect.Attributes("Fax").Value = "") Then
+                        stringbuilder1.Append("Fax : " + nSelect.Attributes("Fax").Value + " ")
+                    ElseIf (Not nSelect.Attributes("Email").Value = "") Then
+                        stringbuilder1.Append("Email :  " + nSelect.Attributes("Email").Value + " ")
+                    End If
 
-                ReportObject = "9"
-                NornenoReport.lblStoreAdd.Text = stringbuilder1.ToString()
+                    ReportObject = "9"
+                    NornenoReport.lblStoreAdd.Text = stringbuilder1.ToString()
 
-                ReportObject = "10"
+                    ReportObject = "10"
 
-                ' Title, colon and value are hidden together, so an empty TIN leaves no stray
-                ' label on the print.
-                If Not nSelect.Attributes("TINNumber").Value = "" Then
-                    NornenoReport.lblTin.Text = nSelect.Attributes("TINNumber").Value
-                Else
-                    NornenoReport.lblTinTitle.Visible = False
-                    NornenoReport.lblTinColon.Visible = False
-                    NornenoReport.lblTin.Visible = False
-                End If
+                    ' Title, colon and value are hidden together, so an empty TIN leaves no stray
+                    ' label on the print.
+                    If Not nSelect.Attributes("TINNumber").Value = "" Then
+                        NornenoReport.lblTin.Text = nSelect.Attributes("TINNumber").Value
+                    Else
+                        NornenoReport.lblTinTitle.Visible = False
+                        NornenoReport.lblTinColon.Visible = False
+                        NornenoReport.lblTin.Visible = False
+                    End If
 
-                ReportObject = "11"
+                    ReportObject = "11"
 
-                ' The CST number follows the same rule: title, colon and value are hidden
-                ' together when it is empty.
-                If Not nSelect.Attributes("CSTNumber").Value = "" Then
-                    NornenoReport.lblCST.Text = nSelect.Attributes("CSTNumber").Value
-                Else
-                    NornenoReport.lblCstTitle.Visible = False
-                    NornenoReport.lblCstColon.Visible = False
-                    NornenoReport.lblCST.Visible = False
-                End If
+                    ' The CST number follows the same rule: title, colon and value are hidden
+                    ' together when it is empty.
+                    If Not nSelect.Attributes("CSTNumber").Value = "" Then
+                        NornenoReport.lblCST.Text = nSelect.Attributes("CSTNumber").Value
+                    Else
+                        NornenoReport.lblCstTitle.Visible = False
+                        NornenoReport.lblCstColon.Visible = False
+                        NornenoReport.lblCST.Visible = False
+                    End If
 
-                ReportObject = "12"
+                    ReportObject = "12"
 
-                If Not nSelect.Attributes("ServiceTaxNumber").Value = "" Then
-                    NornenoReport.lblTax.Text = "Service Tax No. : " + nSelect.Attributes("ServiceTaxNumber").Value
-                Else
-                    NornenoReport.lblTax.Visible = False
+                    If Not nSelect.Attributes("ServiceTaxNumber").Value = "" Then
+                        NornenoReport.lblTax.Text = "Service Tax No. : " + nSelect.Attributes("ServiceTaxNumber").Value
+                    Else
+                        NornenoReport.lblTax.Visible = False
+                    End If
                 End If
 
                 ReportObject = "12.1"
@@ -278,7 +281,7 @@ Public Class BraveTro
 
                 ReportObject = "13"
 
-                NornenoReport.lblBranch.Text = nSelect.Attributes("StoreName").Value
+                If ds.Tables(0).Rows(0)("WarehouseCode") <> 0 Then NornenoReport.lblBranch.Text = nSelect.Attributes("StoreName").Value
 
                 stringbuilder1 = New Text.StringBuilder
 

@@ -42,6 +42,14 @@ Public Class ShowBraveTroTests
         For Each id As String In {"lblTinTitle", "lblTinColon", "lblTin", "lblCstTitle", "lblCstColon", "lblCST", "lblTax"}
             Assert.Null(Text(html, id))
         Next
+
+        ' Warehouse code 0: no issuing store, its blocks as designed, the rest printed.
+        Execute("UPDATE InternalPO SET WarehouseCode = 0")
+        html = Fetch()
+        Assert.Equal("", Text(html, "cellStrBrName"))
+        Assert.Equal("", Text(html, "lblStoreAdd"))
+        Assert.Equal("Internal Purchase Order", Text(html, "cellBillCopy"))
+        Assert.Equal("Requesting Store", Text(html, "lblCustomerName"))
     End Sub
 
     <Fact>
