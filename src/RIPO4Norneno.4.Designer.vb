@@ -1,4 +1,0 @@
-Partial Class RIPO4Norneno
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
