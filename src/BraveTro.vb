@@ -44,8 +44,6 @@ Public Class BraveTro
         Dim strCaption As String
 
         Dim stringbuilder1 As New Text.StringBuilder()
-        Dim stringbuilder2 As New Text.StringBuilder()
-        Dim StrBuildAmountTax As New Text.StringBuilder()
 
         Dim ds As Data.DataSet
         Dim ds1 As Data.DataSet
@@ -56,19 +54,14 @@ Public Class BraveTro
         Dim drow As DataRow
         Dim strSerialNo As String
         Dim strPrintText As String
-        Dim DiscAmount As Double
-        Dim StrBuilder As New Text.StringBuilder
         Dim ReportObject As String = ""
         strPrintText = ""
-        DiscAmount = 0
         Dim strPrecision As String
         Dim strRepPrecision As String
         Dim NornenoReport As RIPO4Norneno
         Dim dblROD As Double = 0.0
         Dim sReader As StringReader
         Dim HeaderMessage As String
-        Dim cTotAmount As Double = 0.0
-        Dim TotNetAmount As Double = 0.0
         Try
 
             Dim EnableIPOConnection As String
@@ -93,11 +86,9 @@ Public Class BraveTro
             NornenoReport = New RIPO4Norneno
 
             Dim paramList As Hashtable = New Hashtable
-            Dim s As String
 
             ' The yyyy-MM-dd pattern keeps only the date part of the order date, with a
             ' four-digit year and two-digit month and day.
-            s = Format(m_IPODate, "yyyy-MM-dd")
             m_date = Format(m_IPODate, "yyyy-MM-dd")
 
             ReportObject = "2"
@@ -112,14 +103,14 @@ Public Class BraveTro
             strOutput = IPOPrintHelper.GetInternalPOCopyHeader4Print(Con, paramList, m_isPending)
             ' Series and number are joined with no separator. For example, series "A" and
             ' number 42 give "A42".
-            strSerialNo = m_IPOSeries & CType(m_IPONumber, String)
+            strSerialNo = m_IPOSeries & m_IPONumber
 
             ReportObject = "3"
 
             strPrintText = IPOPrintHelper.GetInternalPOCopyDetail4Print(Con, paramList, m_isPending, 0)
 
 
-            m_IPONo = m_IPOSeries & CType(m_IPONumber, String)
+            m_IPONo = m_IPOSeries & m_IPONumber
 
             ReportObject = "4"
 
@@ -428,7 +419,6 @@ Public Class BraveTro
 
 
                 ReportObject = "15"
-                Dim LineLevelDiscount As Double = 0
 
 
                 Dim nTotAmount As Double = 0
@@ -440,7 +430,6 @@ Public Class BraveTro
 
                     nTotAmount = nTotAmount + IIf(IsDBNull(drow("TotalPrice")), 0, drow("TotalPrice"))
 
-                    LineLevelDiscount = 0
                     ' This is the sum of purchase price times indent quantity. For example,
                     ' lines of 2 × 50 and 3 × 10 give 130.00.
                     nTotalSav = nTotalSav + (IIf(IsDBNull(drow("PurchasePrice")), 0, drow("PurchasePrice")) * (IIf(IsDBNull(drow("IndentQuantity")), 0, drow("IndentQuantity"))))

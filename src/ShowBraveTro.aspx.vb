@@ -1,7 +1,6 @@
 Imports Fennoren.Shopaid.Interfaces
 Imports Fennoren.Web.Util4POPrint
 Imports Fennoren.Web.Util4IPOPrint
-Imports System.Web.HttpRequest
 Imports System.Xml
 Partial Public Class ShowBraveTro
     Inherits System.Web.UI.Page
