@@ -43,7 +43,7 @@ Public Class BraveTro
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IPOPrint.CreatePrint
         Dim strCaption As String
 
-        Dim stringbuilder1 As New Text.StringBuilder()
+        Dim StoreAddress As New Text.StringBuilder()
 
         Dim ds As Data.DataSet
         Dim ds1 As Data.DataSet
@@ -189,45 +189,45 @@ Public Class BraveTro
                     ' Each address line ends with a comma and a line break. The city line ends
                     ' with a full stop.
                     If Not nSelect.Attributes("Address1").Value = "" Then
-                        stringbuilder1.Append(nSelect.Attributes("Address1").Value + "," + vbCrLf)
+                        StoreAddress.Append(nSelect.Attributes("Address1").Value + "," + vbCrLf)
                     End If
 
                     If Not nSelect.Attributes("Address2").Value = "" Then
-                        stringbuilder1.Append(nSelect.Attributes("Address2").Value + "," + vbCrLf)
+                        StoreAddress.Append(nSelect.Attributes("Address2").Value + "," + vbCrLf)
                     End If
 
                     If Not nSelect.Attributes("Address3").Value = "" Then
-                        stringbuilder1.Append(nSelect.Attributes("Address3").Value + "," + vbCrLf)
+                        StoreAddress.Append(nSelect.Attributes("Address3").Value + "," + vbCrLf)
                     End If
 
                     If (Not nSelect.Attributes("CityName").Value = "") And (Not nSelect.Attributes("Pincode").Value = "") Then
-                        stringbuilder1.Append(nSelect.Attributes("CityName").Value + " - " + nSelect.Attributes("Pincode").Value + "." + vbCrLf)
+                        StoreAddress.Append(nSelect.Attributes("CityName").Value + " - " + nSelect.Attributes("Pincode").Value + "." + vbCrLf)
                     Else
                         ' When the pincode is empty, the city is printed alone with its full stop.
-                        stringbuilder1.Append(nSelect.Attributes("CityName").Value + "." + vbCrLf)
+                        StoreAddress.Append(nSelect.Attributes("CityName").Value + "." + vbCrLf)
                     End If
 
                     If (Not nSelect.Attributes("Mobile").Value = "") And (Not nSelect.Attributes("LandLine").Value = "") Then
-                        stringbuilder1.Append("Mobile : " + nSelect.Attributes("Mobile").Value + " , Telephone No : " + nSelect.Attributes("LandLine").Value + "")
+                        StoreAddress.Append("Mobile : " + nSelect.Attributes("Mobile").Value + " , Telephone No : " + nSelect.Attributes("LandLine").Value + "")
                     ElseIf (Not nSelect.Attributes("Mobile").Value = "") Then
-                        stringbuilder1.Append("Mobile : " + nSelect.Attributes("Mobile").Value + " ")
+                        StoreAddress.Append("Mobile : " + nSelect.Attributes("Mobile").Value + " ")
                     ElseIf (Not nSelect.Attributes("LandLine").Value = "") Then
-                        stringbuilder1.Append("Telephone No : " + nSelect.Attributes("LandLine").Value + " ")
+                        StoreAddress.Append("Telephone No : " + nSelect.Attributes("LandLine").Value + " ")
                     End If
                     ' This line break is added even when neither phone number exists, which leaves
                     ' the fax and email line on its own row.
-                    stringbuilder1.Append(vbCrLf)
+                    StoreAddress.Append(vbCrLf)
 
                     If (Not nSelect.Attributes("Fax").Value = "") And (Not nSelect.Attributes("Email").Value = "") Then
-                        stringbuilder1.Append("Fax : " + nSelect.Attributes("Fax").Value + " , Email : " + nSelect.Attributes("Email").Value)
+                        StoreAddress.Append("Fax : " + nSelect.Attributes("Fax").Value + " , Email : " + nSelect.Attributes("Email").Value)
                     ElseIf (Not nSelect.Attributes("Fax").Value = "") Then
-                        stringbuilder1.Append("Fax : " + nSelect.Attributes("Fax").Value + " ")
+                        StoreAddress.Append("Fax : " + nSelect.Attributes("Fax").Value + " ")
                     ElseIf (Not nSelect.Attributes("Email").Value = "") Then
-                        stringbuilder1.Append("Email :  " + nSelect.Attributes("Email").Value + " ")
+                        StoreAddress.Append("Email :  " + nSelect.Attributes("Email").Value + " ")
                     End If
 
                     ReportObject = "9"
-                    NornenoReport.lblStoreAdd.Text = stringbuilder1.ToString()
+                    NornenoReport.lblStoreAdd.Text = StoreAddress.ToString()
 
                     ReportObject = "10"
 
@@ -274,7 +274,7 @@ Public Class BraveTro
 
                 If ds.Tables(0).Rows(0)("WarehouseCode") <> 0 Then NornenoReport.lblBranch.Text = nSelect.Attributes("StoreName").Value
 
-                stringbuilder1 = New Text.StringBuilder
+                StoreAddress = New Text.StringBuilder
 
                 ReportObject = "14"
 
@@ -422,7 +422,7 @@ Public Class BraveTro
 
 
                 Dim nTotAmount As Double = 0
-                Dim nTotalSav As Double = 0
+                Dim nTotalMRP As Double = 0
 
                 ' This loop also visits the padding rows. Null fields count as 0, so blank
                 ' rows add nothing to either total.
@@ -432,12 +432,12 @@ Public Class BraveTro
 
                     ' This is the sum of purchase price times indent quantity. For example,
                     ' lines of 2 × 50 and 3 × 10 give 130.00.
-                    nTotalSav = nTotalSav + (IIf(IsDBNull(drow("PurchasePrice")), 0, drow("PurchasePrice")) * (IIf(IsDBNull(drow("IndentQuantity")), 0, drow("IndentQuantity"))))
+                    nTotalMRP = nTotalMRP + (IIf(IsDBNull(drow("PurchasePrice")), 0, drow("PurchasePrice")) * (IIf(IsDBNull(drow("IndentQuantity")), 0, drow("IndentQuantity"))))
                 Next
                 ReportObject = "16"
 
                 NornenoReport.cellTotalAmt.Text = Format(nTotAmount, "FIXED")
-                NornenoReport.cellmrptotal.Text = Format(nTotalSav, "FIXED")
+                NornenoReport.cellmrptotal.Text = Format(nTotalMRP, "FIXED")
 
                 ' The store-specific terms file <StoreCode>.rtf is tried first, then
                 ' Terms.rtf. Both are looked up under a folder named after the client with
